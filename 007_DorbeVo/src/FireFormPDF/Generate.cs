@@ -64,7 +64,7 @@ namespace FireFormPDF
 				Rectangle pageSize = reader.GetPageSize(1);
 				PdfContentByte overContent = stamper.GetOverContent(1);
 				overContent.SaveState();
-				pageSize.BackgroundColor = Color.WHITE;
+				pageSize.BackgroundColor = BaseColor.White;
 				overContent.Rectangle(pageSize);
 				overContent.RestoreState();
 			}
@@ -81,10 +81,10 @@ namespace FireFormPDF
 			// The valure is the value you want to write to the PDF.
 			var fields = data.ToDictionary(q => q.Name, q => q);
 
-			Hashtable hashfields2 = stamper.AcroFields.Fields;
+			IDictionary<string, AcroFields.Item> hashfields2 = stamper.AcroFields.Fields;
 			// Template fields with no data keep their content. Data whose name matches no field is
 			// ignored.
-			foreach (DictionaryEntry de in hashfields2)
+			foreach (KeyValuePair<string, AcroFields.Item> de in hashfields2)
 			{
 				string key = de.Key.ToString();
 				if (!fields.ContainsKey(key))

@@ -1,0 +1,5 @@
+namespace System.Data.SqlClient
+{
+    public class SqlConnection { }
+    public class SqlTransaction { }
+}
