@@ -1,5 +1,5 @@
 /*
- * Declares the 2020 1094-C record as the interface I_1094_C. Implementing classes hold the values,
+ * Declares the 2020 1094-C record as the interface IForm1094C. Implementing classes hold the values,
  * while each property's attributes hold its metadata. Attributes do nothing on their own, so
  * titles, ordering, limits and casing take effect only in code that reads them. In display order,
  * the properties run from a ten-field employer block tied to IPayer names, through contact and
@@ -8,7 +8,6 @@
  * answers are bool? and counts are int?, so a blank cell stays distinct from false or zero.
  */
 using System.Collections.Generic;
-using WelmeTixCode;
 
 namespace DorbeVo.Forms2020
 {
@@ -22,7 +21,7 @@ namespace DorbeVo.Forms2020
     [FormType("1094-C")]
     [ImportExportTitle("1094-C")]
     [DisplayOrder(29)]
-    public interface I_1094_C: IId
+    public interface IForm1094C: IId
     {
         /// <summary>
         /// This is the only method in the contract and the only member with no attributes, so it
@@ -48,7 +47,7 @@ namespace DorbeVo.Forms2020
         /// This field uses the namespace-qualified DorbeVo.Required where its neighbours write
         /// plain Required. The qualified form fixes which attribute is applied whatever the using
         /// directives bring in. The plain form resolves by normal C# name lookup, which searches
-        /// enclosing namespaces such as DorbeVo before the file-level using of WelmeTixCode.
+        /// enclosing namespaces such as DorbeVo before any file-level using directive.
         /// </summary>
         [IPayer("Name")]
         [ImportExportColumnName("Employer's name")]

@@ -11,7 +11,6 @@
 using System;
 using System.Collections.Generic;
 
-using FireFormCode;
 
 namespace DorbeVo.Forms2020
 {

@@ -3,7 +3,6 @@ using System.IO;
 using System.Collections.Generic;
 using System.Linq;
 using System.Reflection;
-using FireFormCode;
 using DorbeVo;
 using DorbeVo.Forms2020;
 using RalriTo.Forms2020;

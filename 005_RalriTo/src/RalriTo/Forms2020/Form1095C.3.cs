@@ -4,7 +4,6 @@ using System.Linq;
 using DorbeVo;
 using DorbeVo.Forms2020;
 using System.Data.Common;
-using FireFormCode.DatabaseOperations;
 
 namespace RalriTo.Forms2020
 {

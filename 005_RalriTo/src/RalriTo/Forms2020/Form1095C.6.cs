@@ -1,7 +1,5 @@
 using System.Collections.Generic;
 using DorbeVo;
-using FireFormCode;
-using GeneralFormTools;
 using DorbeVo.Forms2020;
 
 namespace RalriTo.Forms2020

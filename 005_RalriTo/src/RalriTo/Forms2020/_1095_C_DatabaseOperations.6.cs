@@ -1,4 +1,3 @@
-using FireFormCode;
 using DorbeVo;
 using DorbeVo.Forms2020;
 using System;

@@ -5,7 +5,6 @@ using RalriTo.Forms2020;
 using DorbeVo;
 using DorbeVo.Forms2020;
 using FireFormPDF;
-using FireFormValidations;
 
 namespace RalriTo.Forms2020
 {

@@ -1,7 +1,5 @@
-using FireFormCode;
 using DorbeVo;
 using DorbeVo.Forms2020;
-using FireFormValidations;
 
 namespace RalriTo.Forms2020
 {
