@@ -7,7 +7,7 @@ Partial Public Class QueryBuilder
   ''' already hold a quoted SQLite printf pattern, quotes included, before that method runs. With
   ''' '%.2f', a sum of 1234.5 becomes the text 1234.50.
   ''' </summary>
-  Private Shared DecimalString As String
+  Private Shared DecimalString As String = "'%.2f'"
 
   ''' <summary>
   ''' Returns a script that replaces viewForm1098PerRecipientPerFiler with one row per finished 1098

@@ -44,9 +44,9 @@ namespace FireFormPDF.Forms2020
 			}
 			// Copy_Browse selects one page per form. Any other kind groups forms one per page by
 			// count.
-			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.Copy_Browse);
+			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 			var template = Assembly.GetExecutingAssembly().GetManifestResourceStream(RESOURCE_NAME);
-			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Print_To_Scale);
+			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var page in newData)
 				gen.ApplyDataToPage(page);
 			// The bytes are copied into memory and the temp file is removed, so the returned
@@ -69,9 +69,9 @@ namespace FireFormPDF.Forms2020
 				var frm = form as RalriTo.Forms2020._1094_B;
 				data.Add(frm.ToFieldData());
 			}
-			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.Copy_Browse);
+			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 			var template = Assembly.GetExecutingAssembly().GetManifestResourceStream(RESOURCE_NAME);
-			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Print_To_Scale);
+			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var page in newData)
 				gen.ApplyDataToPage(page);
 

@@ -1,6 +1,5 @@
 namespace RalriTo.Forms2020
 {
-	using FireFormCode.BaseClasses_And_Interfaces;
 	using DorbeVo;
 	using DorbeVo.Forms2020;
 	using System;

@@ -61,12 +61,12 @@ namespace FireFormPDF.Forms2020
 
 			// Original forms repeat the same recipient in every slot on a page. Other kinds pack
 			// consecutive forms into the slots.
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_Lndscp_Backer.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -101,12 +101,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_Lndscp_Backer.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -225,12 +225,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_FrVwng.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -262,12 +262,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_FrVwng.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -369,12 +369,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_OUTPUT_Prtrt.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -406,12 +406,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_OUTPUT_Prtrt.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -513,12 +513,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_OUTPUT_Lndscp_Prt3.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);
@@ -550,12 +550,12 @@ namespace FireFormPDF.Forms2020
 				inputData.Add(actualForm.ToFieldData());
 			}
 
-			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.Original;
+			bool datasetPerEachNumberOfCopies = parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage;
 			var groupedData = FillFormsData(inputData, Print_1095CIRS_2020_OUTPUT_Lndscp_Prt3.FORMS_PER_PAGE, datasetPerEachNumberOfCopies);
 
 			var assembly = System.Reflection.Assembly.GetExecutingAssembly();
 			var pdfTemplate = assembly.GetManifestResourceStream(RESOURCE_NAME);
-			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Default);
+			var generate = new Generate(pdfTemplate, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var groupData in groupedData)
 			{
 				generate.ApplyDataToPage(groupData);

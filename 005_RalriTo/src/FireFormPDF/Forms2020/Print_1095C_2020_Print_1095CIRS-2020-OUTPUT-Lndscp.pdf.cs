@@ -51,12 +51,12 @@ namespace FireFormPDF.Forms2020
                  dataList.Add(concrete.ToFieldData());
             }
 
-            var adaptedData = FillFormsData(dataList, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SingleForm);
+            var adaptedData = FillFormsData(dataList, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             var assembly = Assembly.GetExecutingAssembly();
             var pdfFile = assembly.GetManifestResourceStream(RESOURCE_NAME);
 
-            Generate pdf = new Generate(pdfFile, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.HighQualityPrint);
+            Generate pdf = new Generate(pdfFile, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 
             foreach (var page in adaptedData)
             {
@@ -94,12 +94,12 @@ namespace FireFormPDF.Forms2020
                  dataList.Add(concrete.ToFieldData());
             }
 
-            var adaptedData = FillFormsData(dataList, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SingleForm);
+            var adaptedData = FillFormsData(dataList, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             var assembly = Assembly.GetExecutingAssembly();
             var pdfFile = assembly.GetManifestResourceStream(RESOURCE_NAME);
 
-            Generate pdf = new Generate(pdfFile, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.HighQualityPrint);
+            Generate pdf = new Generate(pdfFile, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 
             foreach (var page in adaptedData)
             {

@@ -4,7 +4,6 @@ namespace RalriTo.Forms2020
     using System.Collections.Generic;
     using System.Data;
     using System.Linq;
-    using FireFormCode;
     using DorbeVo;
     using DorbeVo.Forms2020;
  

@@ -4,11 +4,149 @@ using System.Data;
 using System.Linq;
 using DorbeVo;
 using DorbeVo.Forms2020;
+using System.Data.SqlClient;
 
 namespace RalriTo.Forms2020
 {
+    [FormType("1095-C")]
+    [FormYear((short)2020)]
+    [DataOperations]
     public partial class _1095_C_DatabaseOperations : IDatabaseOperations
     {
+        private SqlConnection _connection = null;
+        private SqlTransaction _transaction = null;
+        private Func<string, string> _encrypt;
+        private Func<string, string> _decrypt;
+
+        public void SetEncryptionMethods(Func<string, string> encrypt, Func<string, string> decrypt)
+        {
+            _encrypt = encrypt;
+            _decrypt = decrypt;
+        }
+
+        public void SetConnection(IDatabaseConnection connection)
+        {
+            _connection = connection.Connection;
+            _transaction = connection.Transaction;
+        }
+
+        public DatabaseOperationResult Select(List<object> dataItems)
+        {
+            CheckConnection();
+            string sql = GetSelectSql();
+            // Returned rows are matched back to the items through the Id lookup.
+            FillDictionary(ChangeListType(dataItems));
+            return ExecuteData(ChangeListType(dataItems), sql);
+        }
+
+        public DatabaseOperationResult Insert(List<object> dataItems)
+        {
+            CheckConnection();
+            return ExecuteSql(ChangeListType(dataItems), GetInsertSql());
+        }
+
+        public DatabaseOperationResult Update(List<object> dataItems)
+        {
+            CheckConnection();
+            string sql = GetUpdateSql();
+            FillDictionary(ChangeListType(dataItems));
+            return ExecuteSql(ChangeListType(dataItems), sql);
+        }
+
+        public DatabaseOperationResult Delete(List<object> dataItems)
+        {
+            CheckConnection();
+            string sql = GetDeleteSql();
+            FillDictionary(ChangeListType(dataItems));
+            return ExecuteSql(ChangeListType(dataItems), sql);
+        }
+
+        private List<I_1095_C> ChangeListType(List<object> objects)
+        {
+            return objects.Where(q => q is I_1095_C).Select(q => (I_1095_C)q).ToList();
+        }
+
+        public List<object> ExtractOperableItems(List<object> objects)
+        {
+            return objects.Where(q => q is I_1095_C).ToList();
+        }
+
+        private void CheckConnection()
+        {
+            if (_connection == null)
+                throw new Exception("SetConnection must be called before other methods");
+        }
+
+        private void ClearDictionaries()
+        {
+            _IdDataObjectDict.Clear();
+        }
+
+        private void FillDictionary(List<I_1095_C> dataItems)
+        {
+            ClearDictionaries();
+            _IdDataObjectDict = dataItems.ToDictionary(x => ((IId)x).Id, x => x);
+        }
+
+        private SqlCommand CreateCommand(List<I_1095_C> dataItems, string sql)
+        {
+            if (_connection.State == ConnectionState.Closed)
+                _connection.Open();
+            var command = new SqlCommand();
+            if (_transaction != null)
+                command.Transaction = _transaction;
+            command.Connection = _connection;
+            command.CommandType = CommandType.Text;
+            command.CommandText = sql;
+            command.Parameters.Add(new SqlParameter("@rows", SqlDbType.Structured) { Value = GetDataIntoTableValue(dataItems), TypeName = "Forms2020.1095-C_tbl" });
+            return command;
+        }
+
+        private DatabaseOperationResult ExecuteData(List<I_1095_C> dataItems, string sql)
+        {
+            try
+            {
+                using (var command = CreateCommand(dataItems, sql))
+                using (var adapter = new SqlDataAdapter(command))
+                {
+                    var dataSet = new DataSet();
+                    adapter.Fill(dataSet);
+                    foreach (DataRow row in dataSet.Tables[0].Rows)
+                    {
+                        var dataItem = FindDataObjectUsingDataRow(row);
+                        if (dataItem == null)
+                            throw new Exception("Value not found when mapping results");
+                        FillObjectFromDataRow(row, dataItem);
+                    }
+                }
+                return new DatabaseOperationResult(true, null, "");
+            }
+            catch (Exception ex)
+            {
+                return new DatabaseOperationResult(false, ex, sql);
+            }
+        }
+
+        private DatabaseOperationResult ExecuteSql(List<I_1095_C> dataItems, string sql)
+        {
+            try
+            {
+                using (var command = CreateCommand(dataItems, sql))
+                    command.ExecuteNonQuery();
+                return new DatabaseOperationResult(true, null, "");
+            }
+            catch (Exception ex)
+            {
+                return new DatabaseOperationResult(false, ex, sql);
+            }
+        }
+
+        private I_1095_C FindDataObjectUsingDataRow(DataRow row)
+        {
+            long id = (long)row["Id"];
+            return _IdDataObjectDict.ContainsKey(id) ? _IdDataObjectDict[id] : null;
+        }
+
         /// <summary>
         /// Copies one 1095-C row into dataObject, reading only the columns that
         /// GetTableParameterColumnNames lists for "Forms2020" / "1095-C_tbl". A property whose

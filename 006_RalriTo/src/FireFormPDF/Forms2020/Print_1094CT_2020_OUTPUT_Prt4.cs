@@ -42,10 +42,10 @@ namespace FireFormPDF.Forms2020
                 RalriTo.Forms2020._1094_C FRWConverted = FRW as RalriTo.Forms2020._1094_C;
                 data.Add(FRWConverted.ToFieldData());
             }
-            var result = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Unified);
+            var result = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
             var assembly = Assembly.GetExecutingAssembly();
             var resource = assembly.GetManifestResourceStream(RESOURCE_NAME);
-            var document = new Generate(resource, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Normal);
+            var document = new Generate(resource, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
             foreach (var section in result)
             {
                 document.ApplyDataToPage(section);
@@ -69,10 +69,10 @@ namespace FireFormPDF.Forms2020
                 RalriTo.Forms2020._1094_C FRWConverted = FRW as RalriTo.Forms2020._1094_C;
                 data.Add(FRWConverted.ToFieldData());
             }
-            var result = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Unified);
+            var result = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
             var assembly = Assembly.GetExecutingAssembly();
             var resource = assembly.GetManifestResourceStream(RESOURCE_NAME);
-            var document = new Generate(resource, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Normal);
+            var document = new Generate(resource, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
             foreach (var section in result)
             {
                 document.ApplyDataToPage(section);

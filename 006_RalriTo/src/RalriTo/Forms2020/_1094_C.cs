@@ -34,6 +34,7 @@ namespace RalriTo.Forms2020
         private string _ALE_Country_;
         private string _ALE_Phone_Number_;
         private string _ALE_Email_;
+        private string _Contact_Name_;
         private string _Contact_Name_First_Name_;
         private string _Contact_Middle_Initial_;
         private string _Contact_Last_Name_;
@@ -147,6 +148,7 @@ namespace RalriTo.Forms2020
         public string ALE_Country_ { get => _ALE_Country_?.Truncate(100).ToUpper(); set => _ALE_Country_ = value?.Truncate(100).ToUpper(); }
         public string ALE_Phone_Number_ { get => _ALE_Phone_Number_?.Truncate(25); set => _ALE_Phone_Number_ = value?.Truncate(25); }
         public string ALE_Email_ { get => _ALE_Email_?.Truncate(250); set => _ALE_Email_ = value?.Truncate(250); }
+        public string Contact_Name_ { get => _Contact_Name_?.Truncate(80); set => _Contact_Name_ = value?.Truncate(80); }
         public string Contact_Name_First_Name_ { get => _Contact_Name_First_Name_?.Truncate(20); set => _Contact_Name_First_Name_ = value?.Truncate(20); }
         public string Contact_Middle_Initial_ { get => _Contact_Middle_Initial_?.Truncate(20); set => _Contact_Middle_Initial_ = value?.Truncate(20); }
         public string Contact_Last_Name_ { get => _Contact_Last_Name_?.Truncate(20); set => _Contact_Last_Name_ = value?.Truncate(20); }

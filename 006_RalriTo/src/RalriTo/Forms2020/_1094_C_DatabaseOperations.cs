@@ -190,6 +190,44 @@ namespace RalriTo.Forms2020
 			return result;
 		}
 
+		private DatabaseOperationResult ExecuteSql(List<IForm1094C> dataItems, string sql)
+		{
+			DatabaseOperationResult result;
+
+			if (_connection.State == System.Data.ConnectionState.Closed)
+				_connection.Open();
+
+			using (SqlCommand command = new SqlCommand())
+			{
+				if (_transaction != null)
+					command.Transaction = _transaction;
+
+				command.Connection = _connection;
+				command.CommandType = System.Data.CommandType.Text;
+				command.CommandText = sql;
+
+				command.Parameters.Add(new SqlParameter()
+				{
+					ParameterName = "@rows",
+					SqlDbType = System.Data.SqlDbType.Structured,
+					Value = GetDataIntoTableValue(dataItems),
+					TypeName = "Forms2020.1094-C_tbl"
+				});
+
+				try
+				{
+					command.ExecuteNonQuery();
+					result = new DatabaseOperationResult(true, null, "");
+				}
+				catch (Exception ex)
+				{
+					result = new DatabaseOperationResult(false, ex, sql);
+				}
+			}
+
+			return result;
+		}
+
 		private IForm1094C FindDataObjectUsingDataRow(System.Data.DataRow row)
 		{
 			// Unboxing requires the Id column to arrive as bigint. A null or other-typed value

@@ -58,12 +58,12 @@ namespace FireFormPDF.Forms2020
             }
 
             // The page count equals the form count in both branches because FORMS_PER_PAGE is 0.
-            List<List<FieldData>> pagesData = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.CorrectedCopiesStartAfterOriginalForms);
+            List<List<FieldData>> pagesData = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
             Stream stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
             // Draft and electronic-file flags come straight from the print parameters.
-            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.ElectronicFile);
+            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 
             foreach (List<FieldData> data in pagesData)
             {
@@ -101,11 +101,11 @@ namespace FireFormPDF.Forms2020
                 formsData.Add(frm.ToFieldData());
             }
 
-            List<List<FieldData>> pagesData = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.CorrectedCopiesStartAfterOriginalForms);
+            List<List<FieldData>> pagesData = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
             Stream stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
-            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.ElectronicFile);
+            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 
             foreach (List<FieldData> data in pagesData)
             {

@@ -57,12 +57,12 @@ namespace FireFormPDF.Forms2020
             }
             // Recipient kind repeats one recipient across a page's slots; other kinds pack
             // successive recipients.
-            List<List<FieldData>> formsDataFilled = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Recipient);
+            List<List<FieldData>> formsDataFilled = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
             var resourceStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
             // The last flag asks Generate for combined output when the print type is Combined.
-            Generate generate = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Combined);
+            Generate generate = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
             foreach (var formData in formsDataFilled)
             {
                 generate.ApplyDataToPage(formData);
@@ -101,11 +101,11 @@ namespace FireFormPDF.Forms2020
                 var innerForm = form as _1095_B;
                 formsData.Add(innerForm.ToFieldData());
             }
-            List<List<FieldData>> formsDataFilled = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Recipient);
+            List<List<FieldData>> formsDataFilled = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
             var resourceStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
-            Generate generate = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Combined);
+            Generate generate = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
             foreach (var formData in formsDataFilled)
             {
                 generate.ApplyDataToPage(formData);

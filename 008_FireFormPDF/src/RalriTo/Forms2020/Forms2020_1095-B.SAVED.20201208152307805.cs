@@ -94,6 +94,8 @@ namespace RalriTo.Forms2020
 
         public bool? Void_ { get; set; }
 
+        private string _Issuer_City_state_country_zip_;
+
         public string Issuer_City_state_country_zip_
         {
             get
@@ -108,7 +110,11 @@ namespace RalriTo.Forms2020
 
                 return csz.Format();
             }
+            // Set from a stored or imported row; the value read is always built from the parts.
+            set { _Issuer_City_state_country_zip_ = value?.Truncate(60); }
         }
+
+        private string _Responsible_city_state_country_zip_;
 
         public string Responsible_city_state_country_zip_
         {
@@ -122,7 +128,11 @@ namespace RalriTo.Forms2020
 
                 return csz.Format();
             }
+            // Set from a stored or imported row; the value read is always built from the parts.
+            set { _Responsible_city_state_country_zip_ = value?.Truncate(60); }
         }
+
+        private string _Responsible_First_Middle_Last_;
 
         /// <summary>
         /// The recipient name fields double as the responsible person's name, so edits through
@@ -140,6 +150,8 @@ namespace RalriTo.Forms2020
 
                 return name.Format();
             }
+            // Set from a stored or imported row; the value read is always built from the parts.
+            set { _Responsible_First_Middle_Last_ = value?.Truncate(70); }
         }
 
 
