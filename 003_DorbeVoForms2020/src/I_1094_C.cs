@@ -161,6 +161,18 @@ namespace DorbeVo.Forms2020
         string Contact_Name_ { get; set; }
 
         /// <summary>
+        /// The parts of the contact's name, which the data object prints and stores.
+        /// </summary>
+        [MaxLength(20)]
+        string Contact_Name_First_Name_ { get; set; }
+        [MaxLength(20)]
+        string Contact_Middle_Initial_ { get; set; }
+        [MaxLength(20)]
+        string Contact_Last_Name_ { get; set; }
+        [MaxLength(20)]
+        string Contact_Suffix_ { get; set; }
+
+        /// <summary>
         /// The hinted xxx-xxx-xxxx form is 12 characters, inside this cap of 25, which is wider
         /// than the 16 allowed for the designated entity's phone.
         /// </summary>

@@ -1,5 +1,6 @@
 using DorbeVo;
 using DorbeVo.Forms2020;
+using RalriTo.Forms2020;
 using System;
 using System.Collections.Generic;
 using System.IO;

@@ -8,6 +8,14 @@ namespace RalriTo.Forms2020
     public partial class Form1095C : I_1095_C, IId, IFormValidation, IFireFormPayer, IFireFormRecipient
     {
         /// <summary>
+        /// Cross-field rules of the form; Validate runs it after the field checks. The 1095-C has
+        /// none beyond those checks.
+        /// </summary>
+        private void FormValidation()
+        {
+        }
+
+        /// <summary>
         /// Records one failed result per named field when the condition is true; with no fields
         /// passed, nothing is recorded.
         /// </summary>
