@@ -58,7 +58,7 @@ namespace AcaExample
 					+ (result.Message.Length > 160 ? result.Message.Substring(0, 160) + "..." : result.Message));
 
 			RunDatabase(items, Path.Combine(output, "forms.db"));
-			RunPrints(items, parameters, output);
+			RunPrints(records, parameters, output);
 
 			foreach (var group in SplitItemsByFormtype.Split(Year, items))
 				Console.WriteLine($"Split: {group.Formtype} ({group.FormYear}) holds {group.Items.Count} item(s)");
@@ -96,17 +96,16 @@ namespace AcaExample
 			}
 		}
 
-		static void RunPrints(List<object> items, PrintParameters parameters, string output)
+		static void RunPrints(Dictionary<string, object> records, PrintParameters parameters, string output)
 		{
 			var files = new List<string>();
-			foreach (var item in items)
+			foreach (var record in records)
 			{
-				var formType = FireFormTypes.GetFormTypes(Year).First(t => FireFormTypes.GetNewFromFormType(Year, t).GetType() == item.GetType());
-				foreach (var printType in FireFormTypes.GetPrintTypes(Year, formType))
+				foreach (var printType in FireFormTypes.GetPrintTypes(Year, record.Key))
 				{
 					var print = FireFormTypes.GetPrintFromPrintFormSelect(printType);
 					string file = Path.Combine(output, printType);
-					using (var pdf = print.PrintToPDF(new List<object> { item }, parameters))
+					using (var pdf = print.PrintToPDF(new List<object> { record.Value }, parameters))
 					using (var stream = File.Create(file))
 						pdf.CopyTo(stream);
 					files.Add(file);
@@ -114,7 +113,7 @@ namespace AcaExample
 				}
 			}
 			FireFormTypes.GetPrintFromPrintFormSelect(FireFormTypes.GetPrintTypes(Year, "1094-B")[0])
-				.Print(items, parameters);
+				.Print(records.Values.ToList(), parameters);
 			Console.WriteLine("Printed to " + Environment.GetEnvironmentVariable("FIREFORM_PRINTER_FOLDER"));
 			string combined = Path.Combine(output, "combined.pdf");
 			using (var pdf = PdfCombine.Combine(files.Take(2).ToList()))

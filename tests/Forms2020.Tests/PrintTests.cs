@@ -56,14 +56,14 @@ namespace Forms2020.Tests
 		public void PdfCombineJoinsFilesAndStreams()
 		{
 			var parameters = FireFormTypes.GetDefaultPrintParameters(false);
-			var first = FireFormTypes.GetPrintFromPrintFormSelect("1094BT-2020-OUTPUT.pdf").PrintToPDF(new List<object> { Records.New("1094-B", 1, "Filers_name1_", "First Filer") }, parameters);
-			var second = FireFormTypes.GetPrintFromPrintFormSelect("1094CT-2020-FrVwng.pdf").PrintToPDF(new List<object> { Records.New("1094-C", 1, "ALE_Name_", "Second Filer") }, parameters);
-			var firstPages = Records.Read(new MemoryStream(((MemoryStream)first).ToArray())).Pages;
-			var secondPages = Records.Read(new MemoryStream(((MemoryStream)second).ToArray())).Pages;
+			var first = ((MemoryStream)FireFormTypes.GetPrintFromPrintFormSelect("1094BT-2020-OUTPUT.pdf").PrintToPDF(new List<object> { Records.New("1094-B", 1, "Filers_name1_", "First Filer") }, parameters)).ToArray();
+			var second = ((MemoryStream)FireFormTypes.GetPrintFromPrintFormSelect("1094CT-2020-FrVwng.pdf").PrintToPDF(new List<object> { Records.New("1094-C", 1, "ALE_Name_", "Second Filer") }, parameters)).ToArray();
+			var firstPages = Records.Read(new MemoryStream(first)).Pages;
+			var secondPages = Records.Read(new MemoryStream(second)).Pages;
 			string file = Path.GetTempFileName();
-			File.WriteAllBytes(file, ((MemoryStream)first).ToArray());
+			File.WriteAllBytes(file, first);
 
-			var fromStreams = Records.Read(PdfCombine.Combine(new List<Stream> { first, second }));
+			var fromStreams = Records.Read(PdfCombine.Combine(new List<Stream> { new MemoryStream(first), new MemoryStream(second) }));
 			Assert.Equal(firstPages + secondPages, fromStreams.Pages);
 			Assert.Contains("First Filer", fromStreams.Text);
 			Assert.Contains("Second Filer", fromStreams.Text);
