@@ -63,6 +63,31 @@ namespace Forms2020.Tests
 			Assert.Contains("\"Employer_identification_number_\":", results[1].Message);
 		}
 
+		// A covered individual fills exactly one of column (d) "all 12 months" or column (e) months.
+		[Theory]
+		[InlineData(true, false, null)]
+		[InlineData(false, true, null)]
+		[InlineData(true, true, "Only complete one column")]
+		[InlineData(false, false, "You must select either box (d)")]
+		public void CoveredIndividualTicksOneCoverageColumn(bool all12Months, bool january, string error)
+		{
+			dynamic record = Records.New("1095-B", 1, "Issuer_EIN_", "12-3456789", "Issuer_Name_", "Example Insurer",
+				"Issuer_Address_", "1 Main St", "Issuer_City_town_", "Springfield", "Issuer_State_province_", "IL", "Issuer_Zipcode_", "62701",
+				"Last_name_", "Doe", "Responsible_Address_", "2 Oak St", "Responsible_City_town_", "Springfield",
+				"Responsible_State_province_", "IL", "Responsible_Zipcode_", "62701", "Responsible_Country_code_", "US",
+				"Origin_health_cover_", "B", "SSN_TIN_", "123-45-6789",
+				"Covered_FirstName1_", "Jane", "Covered_LastName1_", "Doe", "Covered_SSN_TIN1_", "123-45-6789");
+			record.Covered_all_12_months1_ = all12Months;
+			record.Jan1_ = january;
+
+			var result = new List<object> { record }.Validate().Single();
+			Assert.Equal(error == null, result.IsValid);
+			if (error == null)
+				Assert.Equal("{  }", result.Message);
+			else
+				Assert.Contains(error, result.Message);
+		}
+
 		[Fact]
 		public void SplitGroupsKnownFormTypesInFirstSeenOrder()
 		{
