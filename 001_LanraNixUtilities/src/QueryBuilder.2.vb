@@ -80,9 +80,8 @@ Partial Public Class QueryBuilder
     ' Recipients with no 1098 row come through the LEFT OUTER JOIN with a NULL IsFinished, and the
     ' same HAVING clause removes them. Printf returns text, so the five amount totals are strings
     ' and compare or sort as text. A NULL NumberOfMortgage counts as one mortgage: counts 2, NULL
-    ' and NULL sum to 4. Every row in a group shares one filer and so one Phone value, so
-    ' CountOfCOMPFEDID equals the number of finished forms, or zero when that filer's Phone is
-    ' NULL. This view has no lkupCountry join, so recipient country codes do not filter it.
+    ' and NULL sum to 4. CountOfCOMPFEDID is the number of finished forms. This view has no
+    ' lkupCountry join, so recipient country codes do not filter it.
     Dim sql As String = "BEGIN TRANSACTION;
 			DROP VIEW IrsForm1098Totals;
             CREATE VIEW IrsForm1098Totals AS
@@ -94,7 +93,7 @@ Partial Public Class QueryBuilder
                Printf(" & DecimalString & ", SUM(t1098.AmtInsurance)) AS INSURANCE,
                Printf(" & DecimalString & ", SUM(t1098.AmtPointPaid)) AS POINTPAID,
                SUM(IfNull(t1098.NumberOfMortgage, 1)) AS NumberMortgage,
-               COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+               COUNT(*) AS CountOfCOMPFEDID
             FROM Filer
                INNER JOIN
                Recipient ON Filer.Id = Recipient.FilerId

@@ -102,10 +102,10 @@ Partial Public Class QueryBuilder
     Public Shared Function ModifyView1099PatrTotals() As String
         ' Grouping includes Patr.IsFinished, so finished and unfinished forms fall into separate
         ' groups, and HAVING keeps only the finished group. A filer with no PATR rows gets a NULL
-        ' IsFinished from the LEFT JOIN and is dropped as well. COUNT(FilerEntity.Phone) counts
-        ' joined rows whose filer phone is not NULL. A filer with a phone and 3 finished forms
-        ' gives 3; a filer without a phone gives 0. Printf returns text, so the totals come out as
-        ' formatted strings rather than numbers.
+        ' IsFinished from the LEFT JOIN and is dropped as well. COUNT(*) counts the joined form
+        ' rows in the group, so a filer with 3 finished forms gives 3, whether or not it has a
+        ' phone. Printf returns text, so the totals come out as formatted strings rather than
+        ' numbers.
         Return "BEGIN TRANSACTION;
 			DROP VIEW IrsForm1099PatrTotals;
             CREATE VIEW IrsForm1099PatrTotals AS
@@ -116,7 +116,7 @@ Partial Public Class QueryBuilder
                     Printf(" + DecimalString + ", SUM(Patr.AmtDomestic)) AS Domestic, Printf(" + DecimalString + ", SUM(Patr.AmtQualifiedPayment)) AS QualifiedPayements, 
                     Printf(" + DecimalString + ", SUM(Patr.AmtInvestment)) AS Investment, Printf(" + DecimalString + ", SUM(Patr.AmtWorkCredit)) AS WorkCredit, 
                     Printf(" + DecimalString + ", SUM(Patr.AmtAdjustment)) AS Adjustment, Printf(" + DecimalString + ", SUM(Patr.AmtOtherCredits)) AS OtherCredits, 
-                    Printf(" + DecimalString + ", SUM(Patr.AmtNonqualified)) AS AmtNonqualified, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    Printf(" + DecimalString + ", SUM(Patr.AmtNonqualified)) AS AmtNonqualified, COUNT(*) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                      Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                      BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -227,14 +227,14 @@ Partial Public Class QueryBuilder
     Public Shared Function ModifyView5498EsaTotals() As String
         ' This follows the same pattern as the PATR totals. Grouping on esa98.IsFinished with
         ' HAVING = 1 leaves only finished forms. Filers with no ESA rows drop out because the LEFT
-        ' JOIN gives them NULL. The count is the number of joined rows with a non-NULL filer
-        ' phone.
+        ' JOIN gives them NULL. The count is the number of joined finished form rows for the
+        ' filer.
         Return "BEGIN TRANSACTION;
 				DROP VIEW IrsForm5498esaTotals;;
                 CREATE VIEW IrsForm5498esaTotals AS
                 SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, esa98.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2,
                     FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, Printf(" + DecimalString + ", SUM(esa98.AmtESA)) AS AmtESA, 
-                    Printf(" + DecimalString + ", SUM(esa98.AmtRollover)) AS Rollover, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    Printf(" + DecimalString + ", SUM(esa98.AmtRollover)) AS Rollover, COUNT(*) AS CountOfCOMPFEDID
               FROM Filer
                    INNER JOIN
                    Recipient ON Filer.Id = Recipient.FilerId

@@ -59,6 +59,22 @@ Public Class QueryBuilderTests
         End Using
     End Sub
 
+    ' The count is of finished forms, also for a filer with no phone.
+    <Fact>
+    Public Sub TotalsCountFinishedForms()
+        Using cn = Db()
+            Run(cn, "UPDATE BusinessEntity SET Phone = NULL")
+            For Each table In {"IrsFormData1098", "IrsFormData1099Patr", "IrsFormData5498Esa"}
+                Run(cn, "INSERT INTO " & table & " (RecipientId, IsFinished) VALUES (1, 1), (1, 1), (1, 0)")
+            Next
+            For Each script In {QueryBuilder.ModifyView1098Totals(), QueryBuilder.ModifyView1099PatrTotals(), QueryBuilder.ModifyView5498EsaTotals()}
+                Recreate(cn, script)
+                Dim view = Regex.Match(script, "CREATE VIEW (\w+)").Groups(1).Value
+                Assert.Equal(2L, CLng(Run(cn, "SELECT CountOfCOMPFEDID FROM " & view)))
+            Next
+        End Using
+    End Sub
+
     ' Equal slots catch a plain UNION, which would keep one of them.
     <Fact>
     Public Sub W3CSumsBothStateSlots()
