@@ -975,7 +975,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnName("Employers Address2")]
         [DisplayOrder(108)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(250)]
         string Employers_address2_ { get; set; }
 
@@ -995,7 +994,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnName("Employees Address2")]
         [DisplayOrder(110)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(250)]
         string Employees_address2_ { get; set; }
         /// <summary>

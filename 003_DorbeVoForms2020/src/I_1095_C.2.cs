@@ -228,14 +228,13 @@ namespace DorbeVo.Forms2020
         string Employee_Street_Addresses { get; set; }
 
         /// <summary>
-        /// Unlike the employer's second address line, this one carries Required; both allow 250
+        /// Like the employer's second address line, this one carries no Required; both allow 250
         /// characters.
         /// </summary>
         [IRecipientAttribute("StreetAddress2")]
         [ImportExportColumnNameAttribute("Street address 2")]
         [DisplayOrderAttribute(16)]
         [ImportExportExampleData("Employee's Address 2 may contain between 1 and 40 characters.")]
-        [Required]
         [MaxLength(250)]
         string Emploee_Street_Address2 { get; set; }
 

@@ -77,7 +77,6 @@ namespace DorbeVo.Forms2020
 		[ImportExportColumnName("Filers Address2")]
 		[DisplayOrder( 3 )]
 		[ImportExportExampleData("")]
-		[Required]
 		[MaxLength(40)]
 		string FILERS_address2 { get; set; }
 

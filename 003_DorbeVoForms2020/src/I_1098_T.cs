@@ -45,7 +45,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnName("Filers Address 2")]
         [DisplayOrder(1)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(250)]
         string FILERS_address_2_ { get; set; }
 
@@ -112,7 +111,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnName("Students Address 2")]
         [DisplayOrder(10)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(250)]
         string STUDENTS_address_2_ { get; set; }
 

@@ -110,7 +110,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnName("Lenders Address2")]
         [DisplayOrder(11)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(40)]
         string LENDERS_address2_ { get; set; }
 
