@@ -631,11 +631,11 @@ namespace DorbeVo.Forms2020
         [DisplayOrder(87)]
         [ImportExportExampleData("True or False")]
         bool? Oct_Aggregated_Group_Ind_ { get; set; }
-        [ImportExportColumnName("34a Minimum Essential Coverage Offer Indicator - October Yes")]
+        [ImportExportColumnName("34a Minimum Essential Coverage Offer Indicator - November Yes")]
         [DisplayOrder(88)]
         [ImportExportExampleData("True or False Entering True will check the 'Yes' checkbox")]
         bool? Nov_MEC_Offer_Yes_ { get; set; }
-        [ImportExportColumnName("34a Minimum Essential Coverage Offer Indicator - October No")]
+        [ImportExportColumnName("34a Minimum Essential Coverage Offer Indicator - November No")]
         [DisplayOrder(89)]
         [ImportExportExampleData("True or False Entering True will check the 'No' checkbox")]
         bool? Nov_MEC_Offer_No_ { get; set; }
