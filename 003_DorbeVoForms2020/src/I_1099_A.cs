@@ -198,7 +198,7 @@ namespace DorbeVo.Forms2020
         [DisplayOrder(23)]
         [ImportExportExampleData("")]
         [Required]
-        [MaxLength(23)]
+        [MaxLength(2)]
         string BORROWERS_state_ { get; set; }
 
         [ImportExportColumnName("Borrowers Country")]
