@@ -23,6 +23,7 @@ namespace Forms2020.Tests
 			}
 			Assert.Empty(FireFormTypes.GetPrintTypes(Records.Year, "1099-X"));
 			Assert.Null(FireFormTypes.GetNewFromFormType(Records.Year, "1099-X"));
+			Assert.Empty(FireFormTypes.GetFormTypes(1999));
 		}
 
 		// One per form type: a value past its MaxLength is cut, ToFieldData prints it, and

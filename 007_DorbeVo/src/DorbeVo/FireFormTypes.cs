@@ -218,6 +218,11 @@ namespace DorbeVo
             {
                 InitDataTypes();
 
+                if (!_dataObjectTypesByYearDict.ContainsKey(formYear))
+                {
+                    return new List<string>(); //empty
+                }
+
                 var types = _dataObjectTypesByYearDict[formYear].Keys; //Data interface types
 
                 var formTypes = types.Select(q => new { FormType = (q.GetCustomAttribute(typeof(FormTypeAttribute)) as FormTypeAttribute).FormType, 
