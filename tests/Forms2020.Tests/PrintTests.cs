@@ -4,6 +4,8 @@ using System.IO;
 using System.Linq;
 using DorbeVo;
 using FireFormPDF;
+using iTextSharp.text;
+using iTextSharp.text.pdf;
 using Xunit;
 
 namespace Forms2020.Tests
@@ -30,6 +32,42 @@ namespace Forms2020.Tests
 				Assert.DoesNotContain("DRAFT", text);
 				Assert.Contains("DRAFT", Records.Read(print.PrintToPDF(forms, FireFormTypes.GetDefaultPrintParameters(true))).Text);
 			}
+		}
+
+		// A template may list a checkbox's Off state before its on state; true must still tick it.
+		[Fact]
+		public void TrueTicksACheckboxWhoseOffStateComesFirst()
+		{
+			var template = new MemoryStream();
+			var document = new Document();
+			var writer = PdfWriter.GetInstance(document, template);
+			document.Open();
+			var box = PdfFormField.CreateCheckBox(writer);
+			box.FieldName = "Box";
+			box.SetWidget(new Rectangle(100, 100, 200, 120), PdfAnnotation.HighlightInvert);
+			foreach (var state in new[] { "Off", "Yes" })
+			{
+				var look = PdfAppearance.CreateAppearance(writer, 100, 20);
+				look.BeginText();
+				look.SetFontAndSize(BaseFont.CreateFont(), 10);
+				look.ShowText("STATE " + state);
+				look.EndText();
+				box.SetAppearance(PdfAnnotation.AppearanceNormal, state, look);
+			}
+			box.AppearanceState = "Off";
+			box.Flags = PdfAnnotation.FLAGS_PRINT;
+			writer.AddAnnotation(box);
+			document.Add(new Paragraph(" "));
+			document.Close();
+
+			var generate = new Generate(new MemoryStream(template.ToArray()));
+			generate.ApplyDataToPage(new List<FieldData> { new FieldDataBool { Name = "Box", Value = true } });
+			string output = Path.GetTempFileName();
+			generate.Save(output);
+			var text = Records.Read(new MemoryStream(File.ReadAllBytes(output))).Text;
+			File.Delete(output);
+			Assert.Contains("STATE Yes", text);
+			Assert.DoesNotContain("STATE Off", text);
 		}
 
 		[Fact]

@@ -23,8 +23,10 @@ namespace FireFormPDF
 		public Generate(string pathToSourcePdf, bool isDraft = false, bool isPrePrinted = false)
 		{
 			this._inputStream = new MemoryStream();
-			FileStream fs = File.OpenRead(pathToSourcePdf);
-			fs.CopyTo(this._inputStream);
+			using (FileStream fs = File.OpenRead(pathToSourcePdf))
+			{
+				fs.CopyTo(this._inputStream);
+			}
 			this._isDraft = isDraft;
 			this._isPrePrinted = isPrePrinted;
 		}
@@ -44,6 +46,14 @@ namespace FireFormPDF
 		/// <param name="data">List of FieldData. Each object in the lis represent a field on the PDF that you want to write data to.</param>
 		public void ApplyDataToPage(List<FieldData> data)
 		{
+			// Checked before ToDictionary so the error names the key. Only the first duplicate is
+			// reported.
+			var duplicateKeys = data.GroupBy(q => q.Name).Where(q => q.Count() > 1).Select(q => q.Key).ToList();
+			if (duplicateKeys.Count > 0)
+			{
+				throw new Exception(string.Format("Duplicate Key Found: [{0}]", duplicateKeys[0]));
+			}
+
 			MemoryStream memstream = new MemoryStream();
 			// The previous copy left the position at the end. Without this rewind, memstream would
 			// be empty and PdfReader would fail.
@@ -67,14 +77,6 @@ namespace FireFormPDF
 				pageSize.BackgroundColor = BaseColor.White;
 				overContent.Rectangle(pageSize);
 				overContent.RestoreState();
-			}
-
-			// Checked before ToDictionary so the error names the key. Only the first duplicate is
-			// reported.
-			var duplicateKeys = data.GroupBy(q => q.Name).Where(q => q.Count() > 1).Select(q => q.Key).ToList();
-			if (duplicateKeys.Count > 0)
-			{
-				throw new Exception(string.Format("Duplicate Key Found: [{0}]", duplicateKeys[0]));
 			}
 
 			// Build dictionary, Key: is the name(id) of the field in the PDF file.
@@ -134,18 +136,24 @@ namespace FireFormPDF
 			PdfCopy pdfCopyProvider = new PdfSmartCopy(document, new FileStream(pathToOutputPdf, FileMode.Create));
 			document.Open();
 
-			foreach (var file in _flattenedForms)
+			try
 			{
-				PdfReader reader = new PdfReader(file);
-				for (int page = 0; page < reader.NumberOfPages; page++)
+				foreach (var file in _flattenedForms)
 				{
-					pdfCopyProvider.AddPage(pdfCopyProvider.GetImportedPage(reader, page + 1));
+					PdfReader reader = new PdfReader(file);
+					for (int page = 0; page < reader.NumberOfPages; page++)
+					{
+						pdfCopyProvider.AddPage(pdfCopyProvider.GetImportedPage(reader, page + 1));
+					}
+					reader.Close();
+					// The temp file is deleted as soon as its pages are copied.
+					File.Delete(file);
 				}
-				// The temp file is deleted as soon as its pages are copied.
-				File.Delete(file);
 			}
-
-			pdfCopyProvider.Close();
+			finally
+			{
+				pdfCopyProvider.Close();
+			}
 		}
 
 		/// <summary>
@@ -292,12 +300,12 @@ namespace FireFormPDF
 			if (field is FieldDataBool)
 			{
 				bool? val = ((FieldDataBool)field).Value;
-				// true selects the first appearance state the field reports. false or null leaves
+				// true selects the first appearance state other than Off. false or null leaves
 				// "".
 				if (val.HasValue && val.Value)
 				{
 					string[] state = fields.GetAppearanceStates(field.Name);
-					value = state[0];
+					value = state.FirstOrDefault(s => s != "Off") ?? state[0];
 				}
 			}
 			return value ?? "";
