@@ -14,12 +14,23 @@ namespace FireFormPDF
 		{
 			List<Stream> filestreams = new List<Stream>();
 
-			foreach (var file in pdfFiles)
+			try
 			{
-				filestreams.Add(File.OpenRead(file));
-			}
+				foreach (var file in pdfFiles)
+				{
+					filestreams.Add(File.OpenRead(file));
+				}
 
-			return PdfCombine.Combine(filestreams);
+				return PdfCombine.Combine(filestreams);
+			}
+			catch
+			{
+				foreach (var opened in filestreams)
+				{
+					opened.Close();
+				}
+				throw;
+			}
 		}
 
 		/// <summary>
