@@ -65,8 +65,7 @@ namespace FireFormPDF
 
 			// Reopened after the using block has closed the writer, so the result is readable from
 			// position 0.
-			FileStream fs = new FileStream(tempfile, FileMode.Open);
-			return fs;
+			return new FileStream(tempfile, FileMode.Open);
 		}
 	}
 }

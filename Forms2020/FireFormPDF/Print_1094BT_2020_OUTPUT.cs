@@ -28,8 +28,7 @@ namespace FireFormPDF.Forms2020
 		public List<I_1094_B> ExtractOperableItems(List<object> objects)
 		{
 			Type type = typeof(I_1094_B);
-            var list = objects.Where(q => type.IsAssignableFrom(q.GetType())).Select(q=>(I_1094_B)q).ToList();
-            return list;
+            return objects.Where(q => type.IsAssignableFrom(q.GetType())).Select(q=>(I_1094_B)q).ToList();
         }
 		public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
 		{

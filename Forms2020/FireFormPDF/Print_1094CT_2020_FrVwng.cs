@@ -26,8 +26,7 @@ namespace FireFormPDF.Forms2020
         public List<IForm1094C> ExtractOperableItems(List<object> objects)
         {
             Type characteristic = typeof(IForm1094C);
-            var result = objects.Where(q => characteristic.IsAssignableFrom(q.GetType())).Select(q => (IForm1094C)q).ToList();
-            return result;
+            return objects.Where(q => characteristic.IsAssignableFrom(q.GetType())).Select(q => (IForm1094C)q).ToList();
         }
         public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
         {

@@ -679,8 +679,7 @@ namespace RalriTo.Forms2020
             var summary = "{ " + String.Join(", ", messages) + " }";
 
             // The result carries this form's Id, the overall flag and the summary text.
-            ValidationResult results = new ValidationResult(this.Id, isValid, summary);
-            return results;
+            return new ValidationResult(this.Id, isValid, summary);
         }
     }
 }

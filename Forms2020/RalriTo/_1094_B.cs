@@ -111,8 +111,7 @@ namespace RalriTo.Forms2020
 				list.Add(string.Format("\"{0}\":\"{1}\"", "form", eString));
 			// With no failures the text is "{  }" and the result is valid.
 			var json = "{ " + string.Join(", ", list) + " }";
-			var result = new ValidationResult(this.Id, allIsValid, json);
-            return result;
+			return new ValidationResult(this.Id, allIsValid, json);
 		}
 		#region Validation
 

@@ -534,8 +534,7 @@ if (set.Contains("Select_Filler_Payer_"))
 			// Drops the final ", " left by the last appended column.
 			columnNameSection = columnNameSection.Substring(0, columnNameSection.Length - 2);
 				selectSection = selectSection.Substring(0, selectSection.Length - 2);
-			string complete = columnNameSection + selectSection + " FROM @rows";
-			return complete;
+			return columnNameSection + selectSection + " FROM @rows";
 		}
 
 		/// <summary>
@@ -605,8 +604,7 @@ if (set.Contains("Select_Filler_Payer_"))
 			// This trim assumes at least one field column was appended. With only Id in the table
 			// type, it would cut into "SET " instead.
 			firstPart = firstPart.Substring(0, firstPart.Length - 2);
-			string wholeThing = firstPart + secondPart + lastPart;
-			return wholeThing;
+			return firstPart + secondPart + lastPart;
 		}
 
 		/// <summary>
@@ -674,8 +672,7 @@ if (set.Contains("Select_Filler_Payer_"))
 			{firstPart += "a.[Select_Filler_Payer_], "; }
 
 			firstPart = firstPart.Substring(0, firstPart.Length - 2);
-			string wholeThing = firstPart + secondPart + lastPart;
-			return wholeThing;
+			return firstPart + secondPart + lastPart;
 		}
 
 		/// <summary>
@@ -686,8 +683,7 @@ if (set.Contains("Select_Filler_Payer_"))
 			string firstPart = "DELETE a ";
 			string secondPart = "FROM [Forms2020].[1094-B] a INNER JOIN @rows b ";
 			string lastPart = "ON a.[Id] = b.Id";
-			string wholeThing = firstPart + secondPart + lastPart;
-			return wholeThing;
+			return firstPart + secondPart + lastPart;
 		}
 
 		/// <summary>

@@ -501,8 +501,7 @@ namespace RalriTo.Forms2020
             var json = "{ " + string.Join(", ", validations) + " }";
             // The record Id is carried into the result so the caller can match it back to this
             // row.
-            ValidationResult result = new ValidationResult(Id, IsValid, json);
-            return result;
+            return new ValidationResult(Id, IsValid, json);
         }
 
         /// <summary>

@@ -277,8 +277,7 @@ namespace RalriTo.Forms2020
             // @rows". The caller must bind a parameter named @rows that carries these columns.
             // Every column name in the text is a literal from this method; the fetched list only
             // chooses among them and never supplies text of its own.
-            String retval = cmd + prm + " FROM @rows";
-            return retval;
+            return cmd + prm + " FROM @rows";
         }
     }
 }

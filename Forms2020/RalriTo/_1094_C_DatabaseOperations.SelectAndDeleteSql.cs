@@ -551,16 +551,14 @@ namespace RalriTo.Forms2020 {
 			// Joins as "... a.[Contact_Suffix_] FROM [Forms2020].[1094-C] a INNER JOIN @rows b ON
 			// a.[Id] = b.Id". The leading space in sqlFromInner is what separates the last column
 			// from FROM.
-			string sql = sqlSelect + sqlFromInner + sqlOn;
-			return sql;
+			return sqlSelect + sqlFromInner + sqlOn;
 		}
 
 		private string GetDeleteSql() {
 			string sqlSelect = "DELETE a ";
 			string sqlFromInner = "FROM [Forms2020].[1094-C] a INNER JOIN @rows b ";
 			string sqlOn = "ON a.[Id] = b.Id";
-			string sql = sqlSelect + sqlFromInner + sqlOn;
-			return sql;
+			return sqlSelect + sqlFromInner + sqlOn;
 		}
 
 		/// <summary>

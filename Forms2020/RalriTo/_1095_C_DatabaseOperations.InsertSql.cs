@@ -577,8 +577,7 @@ namespace RalriTo.Forms2020
 			// must come first when they are joined. The space before FROM is needed because the
 			// trimmed list ends directly in "]". With Id and Void_ matched, the text is "INSERT
 			// INTO [Forms2020].[1095-C] ([Id], [Void_]) SELECT [Id], [Void_] FROM @rows".
-			string allText = results + values + " FROM @rows";
-			return allText;
+			return results + values + " FROM @rows";
 
 		}
 

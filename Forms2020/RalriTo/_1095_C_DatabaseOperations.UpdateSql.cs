@@ -1065,8 +1065,7 @@ namespace RalriTo.Forms2020 {
 			line = line.Substring(0, line.Length - 2);
 			// fromLine ends with a space, so onLine can follow it directly without one. No
 			// terminating semicolon is added, so the caller receives a single statement.
-			string retVal = line + fromLine + onLine;
-			return retVal;
+			return line + fromLine + onLine;
 		}
 		#endregion
 	}
