@@ -43,7 +43,7 @@ namespace FireFormPDF.Forms2020
 			}
 			// Copy_Browse gives each form its own page. The other kinds group forms by count,
 			// which here is also one form per page.
-			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
+			var newData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 			var template = Assembly.GetExecutingAssembly().GetManifestResourceStream(RESOURCE_NAME);
 			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var page in newData)
@@ -69,7 +69,7 @@ namespace FireFormPDF.Forms2020
 				var frm = form as RalriTo.Forms2020._1094_B;
 				data.Add(frm.ToFieldData());
 			}
-			var newData = FillFormsData(data, 1, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
+			var newData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.OneRecipientPerPage);
 			var template = Assembly.GetExecutingAssembly().GetManifestResourceStream(RESOURCE_NAME);
 			var gen = new FireFormPDF.Generate(template, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
 			foreach (var page in newData)
