@@ -166,8 +166,7 @@ namespace FireFormPDF
 
 		/// <summary>
 		/// Shrinks the font one point at a time until the text fits the field's width. Only the
-		/// first widget position is measured. textSpaceH holds the width (right minus left) and
-		/// textSpaceW the height.
+		/// first widget position is measured.
 		/// </summary>
 		private void SetFieldSize(string name, AcroFields fields, FieldData field)
 		{
@@ -193,8 +192,8 @@ namespace FireFormPDF
 
 			float[] textPos = fields.GetFieldPositions(name); //0: FID, 1: textSpace.Left, 2: textSpace.Bottom, 3: textSpace.Right, 4: textSpace.Top
 
-			float textSpaceH = textPos[3] - textPos[1];
-			float textSpaceW = textPos[4] - textPos[2];
+			float textSpaceWidth = textPos[3] - textPos[1];
+			float textSpaceHeight = textPos[4] - textPos[2];
 
 			//get the font
 			Font font = FontFactory.GetFont(fontPath, size);
@@ -207,7 +206,7 @@ namespace FireFormPDF
 
 			//is the font larger than the field is tall Note: this isn't an exact science because one field may be 15 tall and another may be 16
 			//				 we need to at least have some max size for the font so subtracting one or two might not always fit for what you are doing
-			if (textHeight * 2 < textSpaceW)
+			if (textHeight * 2 < textSpaceHeight)
 			{
 				//it will use default values
 				return;
@@ -233,7 +232,7 @@ namespace FireFormPDF
 					}
 
 					//the width is longer then the field
-					if (textWidth > textSpaceH)
+					if (textWidth > textSpaceWidth)
 					{
 						//reduce the font size
 						size--;
@@ -243,7 +242,7 @@ namespace FireFormPDF
 						//see if we need to program the flags, such as autosizing
 						fields.SetFieldProperty(name, "textsize", size, null);
 					}
-				} while (textWidth > textSpaceH);
+				} while (textWidth > textSpaceWidth);
 
 			}
 		}
