@@ -26,13 +26,15 @@ Public Class QueryBuilderTests
     End Function
 
     ' The DROP VIEW of every script needs the view to exist, so a stand-in view comes first.
-    Private Shared Sub Recreate(cn As SQLiteConnection, script As String)
+    ' Returns the view's name.
+    Private Shared Function Recreate(cn As SQLiteConnection, script As String) As String
         Dim name = Regex.Match(script, "CREATE VIEW (\w+)").Groups(1).Value
         Run(cn, "CREATE VIEW " & name & " AS SELECT 1")
         Run(cn, script)
         Run(cn, script)
         Run(cn, "SELECT * FROM " & name)
-    End Sub
+        Return name
+    End Function
 
     <Fact>
     Public Sub EveryScriptRunsOnTheSchema()
@@ -68,8 +70,7 @@ Public Class QueryBuilderTests
                 Run(cn, "INSERT INTO " & table & " (RecipientId, IsFinished) VALUES (1, 1), (1, 1), (1, 0)")
             Next
             For Each script In {QueryBuilder.ModifyView1098Totals(), QueryBuilder.ModifyView1099PatrTotals(), QueryBuilder.ModifyView5498EsaTotals()}
-                Recreate(cn, script)
-                Dim view = Regex.Match(script, "CREATE VIEW (\w+)").Groups(1).Value
+                Dim view = Recreate(cn, script)
                 Assert.Equal(2L, CLng(Run(cn, "SELECT CountOfCOMPFEDID FROM " & view)))
             Next
         End Using
