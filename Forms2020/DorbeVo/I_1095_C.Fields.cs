@@ -175,7 +175,6 @@ namespace DorbeVo.Forms2020
         [ImportExportColumnNameAttribute("Employee's first name")]
         [DisplayOrderAttribute(11)]
         [ImportExportExampleData("Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
-        [Required]
         [MaxLength(20)]
         string Employee_First_name_ { get; set; }
 
@@ -205,13 +204,12 @@ namespace DorbeVo.Forms2020
 
         /// <summary>
         /// The hint caps a suffix at 4 characters, e.g. JR or III, while the attribute width is 25.
-        /// Marked Required like the other name parts.
+        /// Optional, as most names have no suffix.
         /// </summary>
         [IRecipientAttribute("Suffix")]
         [ImportExportColumnNameAttribute("Employee's suffix")]
         [DisplayOrderAttribute(14)]
         [ImportExportExampleData("Employee's Suffix must contain maximum 4 characters. It may only contain A-Z, 0-9, hyphens (-), apostrophes ('), ampersand (&), period (.) and comma (,).")]
-        [Required]
         [MaxLength(25)]
         string Employees_suffix_ { get; set; }
 

@@ -137,13 +137,12 @@ namespace DorbeVo.Forms2020
 		[MaxLength(11)]
 		string LENDERS_TIN_ { get; set; }
 		/// <summary>
-		/// The first and last name fields are both Required. A blank in either fails validation.
+		/// Only the last name is Required: a recipient with one name enters it there alone.
 		/// </summary>
 		[IRecipient( "FirstName" )]
 		[ImportExportColumnName( "Recipient's/Lender's first name" )]
 		[DisplayOrder(11)]
 		[ImportExportExampleData( "Recipient's/Lender's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. " )]
-		[Required]
 		[MaxLength(250)]
 		string LENDERS_name1_ { get; set; }
 		[IRecipient( "LastName" )]
@@ -270,7 +269,6 @@ namespace DorbeVo.Forms2020
 		[ImportExportColumnName( "8 Address or description of property securing mortgage (see instructions)" )]
 		[DisplayOrder(28)]
 		[ImportExportExampleData( "Maximum alpha-numeric characters allowed is 39." )]
-		[Required]
 		[MaxLength(39)]
 		string Description_property1_ { get; set; }
 		/// <summary>
@@ -280,7 +278,6 @@ namespace DorbeVo.Forms2020
 		[ImportExportColumnName( "9 Number of properties securing the mortgage" )]
 		[DisplayOrder(29)]
 		[ImportExportExampleData( "If there is more than one property securing the mortgage, enter the total number of properties secured by this mortgage. Up to 4 numeric characters." )]
-		[Required]
 		[MaxLength(4)]
 		string Number_properties_ { get; set; }
 		[ImportExportColumnName( "10 Other" )]

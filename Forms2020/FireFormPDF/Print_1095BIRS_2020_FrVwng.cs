@@ -61,7 +61,7 @@ namespace FireFormPDF.Forms2020
 
             Assembly assembly = Assembly.GetExecutingAssembly();
             var resourceStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
-            // The last flag asks Generate for combined output when the print type is Combined.
+            // The last flag has Generate blank the form behind the data for PrePrintedForm.
             Generate generate = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.PrePrintedForm);
             foreach (var formData in formsDataFilled)
             {

@@ -570,12 +570,13 @@ namespace RalriTo.Forms2020
             // Recipient-side registration works the same way: listing a name lets any failure on
             // it clear isRecipientValid.
             _recipientFields.Add("Employee_SSN_");
-            _formErrors.Add(Validators.Employee_First_Name(Employee_First_name_, "Employee_First_name_"));
+            _formErrors.Add(Validators.Recipient_Name(Employee_First_name_, "Employee_First_name_"));
             _recipientFields.Add("Employee_First_name_");
 
             _formErrors.Add(Validators.Recipient_Middle_Initial(Employee_Middle_name_, "Employee_Middle_name_"));
             _recipientFields.Add("Employee_Middle_name_");
 
+            _formErrors.Add(Validators.IsRequired(Employee_Last_name_, "Employee_Last_name_"));
             _formErrors.Add(Validators.Recipient_Name(Employee_Last_name_, "Employee_Last_name_"));
             _recipientFields.Add("Employee_Last_name_");
 

@@ -89,6 +89,21 @@ namespace Forms2020.Tests
 				Assert.Contains(error, result.Message);
 		}
 
+		// A 1095-C employee with one name gives it as the last name and leaves the first blank.
+		[Theory]
+		[InlineData("", "Example Co", true)]
+		[InlineData("Jane", "", false)]
+		public void EmployeeNeedsALastNameOnly(string first, string last, bool valid)
+		{
+			var record = Records.New("1095-C", 1, "ALE_Name", "Example Employer", "ALE_City_Town_", "Springfield",
+				"ALE_ZIP_Foreign_", "62701", "Employee_First_name_", first, "Employee_Last_name_", last,
+				"Employee_State_Province_", "IL", "Employee_ZIP_Foreign_Code_", "62701", "Employee_Country_", "US");
+
+			var result = new List<object> { record }.Validate().Single();
+			Assert.True(valid == result.IsValid, result.Message);
+			Assert.Equal(valid, !result.Message.Contains("\"Employee_Last_name_\":"));
+		}
+
 		[Fact]
 		public void SplitGroupsKnownFormTypesInFirstSeenOrder()
 		{
